@@ -1,0 +1,198 @@
+Option Explicit On
+
+#Region "About_LifeTrack"
+
+''  This module is the Main form of an app that tracks the
+''  progress of a real-life event such as a Pregnancy.
+''
+''  The due date and the title are recorded in the settings.
+''
+
+#End Region
+
+
+Public Class Form1
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '' Local Variable Declarations
+        Dim s1 As String
+
+        ''Retrieve the Due Date
+        ''
+        s1 = GetSetting("LifeTrack", "Default Settings", "DueDate", "")
+        ''
+        DateTimePicker1.Text = s1
+
+        '' Lables 04/11/01
+        ''
+        Dim s2 As String
+        s2 = GetSetting("LifeTrack", "Default Settings", "Name1", "")
+        ''
+        lblName1.Text = s2
+
+
+    End Sub
+
+
+    Public Function ProgressCalc()
+        ' Local Variable declarations
+        Dim d4, intToday, intDue As Integer
+        Dim dtmDis As DateTime
+        Dim sngWeeksIn, sngWeeksToGo As Single
+        ' 280 days is 40 weeks, so intWeeksPreg is 40.
+        Dim intTotalPreg As Integer = 280
+        Dim intWeeksPreg As Integer = intTotalPreg \ 7
+        Dim intStartPreg As Integer
+
+        ' Assigning a Double to an Integer rounds to the nearest whole number, with ties going to
+        ' even, so the time of day decides which day number this becomes.
+        intToday = (CType(DateTime.Now, DateTime)).ToOADate + 0.5
+        ' This parses the picker's display text using the current culture.
+        dtmDis = CType(DateTimePicker1.Text, DateTime)
+        intDue = dtmDis.ToOADate
+
+
+        ' DateDiff counts calendar-day boundaries, so a due date of today gives 0 and still takes
+        ' this branch.
+        If DateDiff(DateInterval.Day, Date.Now, dtmDis) >= 0 Then
+            ' ++++++++++++++++++++++++++++++++++++++++++++++++++++++
+            ' Date has not past so do the Progressbars
+
+            intStartPreg = (dtmDis.AddDays(-CDbl(intTotalPreg))).ToOADate
+
+            ' Days To Go 
+            d4 = intDue - intToday
+            lblDaystogo.Text = CStr(d4)
+
+            ' Weeks To Go
+            sngWeeksToGo = d4 / 7
+            lblWeeksToGo.Text = String.Format("{0:n1}", sngWeeksToGo)
+
+            ' Days In
+            d4 = intTotalPreg - d4
+            lblDaysIn.Text = CStr(d4)
+
+            ' Weeks In
+            sngWeeksIn = d4 / 7
+            lblWeeksIn.Text = String.Format("{0:n1}", sngWeeksIn)
+
+            Dim i As Integer = d4
+
+            ' Only the first matching Case runs, so 91 goes to the first trimester and 182 to the
+            ' second. A negative count matches no Case and leaves the bars as they were.
+            Select Case i
+                Case 0 To 91
+                    ' The value must stay within the bar's Minimum and Maximum from the designer
+                    ' (0-91, 91-182 and 182-281), or the bar throws.
+                    ProgressBar1T.Value = d4
+                    ProgressBar2T.Value = 91
+                    ProgressBar3T.Value = 182
+                Case 91 To 182
+                    ProgressBar1T.Value = 91
+                    ProgressBar2T.Value = d4
+                    ProgressBar3T.Value = 182
+                Case 182 To 281
+                    ProgressBar1T.Value = 91
+                    ProgressBar2T.Value = 182
+                    ProgressBar3T.Value = d4
+                Case > 281
+                    ProgressBar1T.Value = 91
+                    ProgressBar2T.Value = 182
+                    ProgressBar3T.Value = 281
+            End Select
+
+
+
+        Else
+
+            lblWeeksIn.Text = ""
+            lblWeeksToGo.Text = ""
+            lblDaystogo.Text = ""
+            lblDaysIn.Text = ""
+
+
+        End If
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Load setting the Text raises this event when the saved date differs from the current one,
+    ''' which runs the first calculation.
+    ''' </summary>
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, _
+             ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+
+        ProgressCalc()
+
+
+    End Sub
+
+    Public Function SaveDueDate()
+        SaveSetting("LifeTrack", "Default Settings", "DueDate", DateTimePicker1.Text)
+
+
+    End Function
+    Private Sub Form1_Closing(ByVal sender As Object, _
+            ByVal e As System.ComponentModel.CancelEventArgs) _
+            Handles MyBase.Closing
+
+        SaveDueDate()
+
+    End Sub
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        SaveDueDate()
+        ' Close raises Closing, which saves the date again.
+        Me.Close()
+    End Sub
+
+
+
+    Public Sub ShowAboutBox()
+        Dim dlgAbout As New about
+        dlgAbout.ShowDialog(Me)
+    End Sub
+    Public Sub ShowName1Box()
+        Dim dlgName1 As New Name1
+        dlgName1.ShowDialog(Me)
+
+    End Sub
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        ShowAboutBox()
+
+    End Sub
+
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+        ShowName1Box()
+
+    End Sub
+
+    Private Sub lblName1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblName1.Click
+        ShowName1Box()
+    End Sub
+
+    ''' <summary>
+    ''' The title is reloaded on every activation, so it updates when the title dialog closes.
+    ''' </summary>
+    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        Dim s2 As String
+        s2 = GetSetting("LifeTrack", "Default Settings", "Name1", "")
+        ''
+        Me.lblName1.Text = s2
+
+    End Sub
+
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        ProgressCalc()
+    End Sub
+
+End Class
