@@ -54,9 +54,8 @@ Public Class Form1
         Dim intWeeksPreg As Integer = intTotalPreg \ 7
         Dim intStartPreg As Integer
 
-        ' Assigning a Double to an Integer rounds to the nearest whole number, with ties going to
-        ' even, so the time of day decides which day number this becomes.
-        intToday = (CType(DateTime.Now, DateTime)).ToOADate + 0.5
+        ' Today is at midnight, so this is today's whole day number, as intDue is the due date's.
+        intToday = (CType(DateTime.Today, DateTime)).ToOADate
         ' This parses the picker's display text using the current culture.
         dtmDis = CType(DateTimePicker1.Text, DateTime)
         intDue = dtmDis.ToOADate
@@ -160,10 +159,12 @@ Public Class Form1
     Public Sub ShowAboutBox()
         Dim dlgAbout As New about
         dlgAbout.ShowDialog(Me)
+        dlgAbout.Dispose()
     End Sub
     Public Sub ShowName1Box()
         Dim dlgName1 As New Name1
         dlgName1.ShowDialog(Me)
+        dlgName1.Dispose()
 
     End Sub
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click

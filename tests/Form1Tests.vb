@@ -61,24 +61,24 @@ Public Class Form1Tests
     Public Sub StartShowsTheSavedDueDateTitleAndFigures()
         Assert.Equal(Today.AddDays(100).ToLongDateString(), main.DateTimePicker1.Text)
         Assert.Equal("Baby A", main.lblName1.Text)
-        Assert.Equal({"181", "25.9", "99", "14.1"}, Figures())
-        Assert.Equal({91, 181, 182}, Bars())
+        Assert.Equal({"180", "25.7", "100", "14.3"}, Figures())
+        Assert.Equal({91, 180, 182}, Bars())
     End Sub
 
     <Fact>
     Public Sub PickingADueDateRecalculates()
         main.DateTimePicker1.Value = Today.AddDays(250)
-        Assert.Equal({"31", "4.4", "249", "35.6"}, Figures())
-        Assert.Equal({31, 91, 182}, Bars())
+        Assert.Equal({"30", "4.3", "250", "35.7"}, Figures())
+        Assert.Equal({30, 91, 182}, Bars())
     End Sub
 
     <Fact>
     Public Sub BarsFollowTheTrimesterAndDatesOutOfRangeLeaveThem()
-        ' Due today counts 281 days in: the last bar is full.
+        ' Due today counts 280 days in, at any time of day.
         main.DateTimePicker1.Value = Today
-        Assert.Equal({91, 182, 281}, Bars())
+        Assert.Equal({91, 182, 280}, Bars())
         ' 91 days in is still the first trimester.
-        main.DateTimePicker1.Value = Today.AddDays(190)
+        main.DateTimePicker1.Value = Today.AddDays(189)
         Assert.Equal({91, 91, 182}, Bars())
         ' More than 280 days ahead leaves the bars as they were.
         main.DateTimePicker1.Value = Today.AddDays(400)
@@ -92,7 +92,7 @@ Public Class Form1Tests
     Public Sub UpdateNowRecalculates()
         main.lblDaysIn.Text = ""
         main.MenuItem6.PerformClick()
-        Assert.Equal("181", main.lblDaysIn.Text)
+        Assert.Equal("180", main.lblDaysIn.Text)
     End Sub
 
     <Fact>
@@ -116,9 +116,14 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FileAboutOpensTheAboutDialogAndOKClosesIt()
-        Dim dlg = OnDialog(Sub() main.MenuItem2.PerformClick(), Sub(d) CType(d, about).btnAboutOK.PerformClick())
+        Dim owner As Form = Nothing
+        Dim dlg = OnDialog(Sub() main.MenuItem2.PerformClick(),
+                           Sub(d)
+                               owner = d.Owner
+                               CType(d, about).btnAboutOK.PerformClick()
+                           End Sub)
         Assert.IsType(Of about)(dlg)
-        Assert.Same(main, dlg.Owner)
+        Assert.Same(main, owner)
         Assert.False(dlg.Visible)
     End Sub
 
