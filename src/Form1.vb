@@ -24,21 +24,13 @@ Public Class Form1
     End Sub
 
     Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        '' Local Variable Declarations
-        Dim s1 As String
-
         ''Retrieve the Due Date
         ''
-        s1 = GetSetting("LifeTrack", "Default Settings", "DueDate", "")
-        ''
-        DateTimePicker1.Text = s1
+        DateTimePicker1.Text = GetSetting("LifeTrack", "Default Settings", "DueDate", "")
 
         '' Lables 04/11/01
         ''
-        Dim s2 As String
-        s2 = GetSetting("LifeTrack", "Default Settings", "Name1", "")
-        ''
-        lblName1.Text = s2
+        lblName1.Text = GetSetting("LifeTrack", "Default Settings", "Name1", "")
 
 
     End Sub
@@ -49,13 +41,10 @@ Public Class Form1
         Dim d4, intToday, intDue As Integer
         Dim dtmDis As DateTime
         Dim sngWeeksIn, sngWeeksToGo As Single
-        ' 280 days is 40 weeks, so intWeeksPreg is 40.
         Dim intTotalPreg As Integer = 280
-        Dim intWeeksPreg As Integer = intTotalPreg \ 7
-        Dim intStartPreg As Integer
 
         ' Today is at midnight, so this is today's whole day number, as intDue is the due date's.
-        intToday = (CType(DateTime.Today, DateTime)).ToOADate
+        intToday = DateTime.Today.ToOADate
         ' This parses the picker's display text using the current culture.
         dtmDis = CType(DateTimePicker1.Text, DateTime)
         intDue = dtmDis.ToOADate
@@ -66,8 +55,6 @@ Public Class Form1
         If DateDiff(DateInterval.Day, Date.Now, dtmDis) >= 0 Then
             ' ++++++++++++++++++++++++++++++++++++++++++++++++++++++
             ' Date has not past so do the Progressbars
-
-            intStartPreg = (dtmDis.AddDays(-CDbl(intTotalPreg))).ToOADate
 
             ' Days To Go 
             d4 = intDue - intToday
@@ -85,11 +72,9 @@ Public Class Form1
             sngWeeksIn = d4 / 7
             lblWeeksIn.Text = String.Format("{0:n1}", sngWeeksIn)
 
-            Dim i As Integer = d4
-
             ' Only the first matching Case runs, so 91 goes to the first trimester and 182 to the
             ' second. A negative count matches no Case and leaves the bars as they were.
-            Select Case i
+            Select Case d4
                 Case 0 To 91
                     ' The value must stay within the bar's Minimum and Maximum from the designer
                     ' (0-91, 91-182 and 182-281), or the bar throws.
@@ -185,10 +170,7 @@ Public Class Form1
     ''' The title is reloaded on every activation, so it updates when the title dialog closes.
     ''' </summary>
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Dim s2 As String
-        s2 = GetSetting("LifeTrack", "Default Settings", "Name1", "")
-        ''
-        Me.lblName1.Text = s2
+        Me.lblName1.Text = GetSetting("LifeTrack", "Default Settings", "Name1", "")
 
     End Sub
 
