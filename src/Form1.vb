@@ -38,7 +38,7 @@ Public Class Form1
 
     Public Function ProgressCalc()
         ' Local Variable declarations
-        Dim d4, intToday, intDue As Integer
+        Dim intDays, intToday, intDue As Integer
         Dim dtmDis As DateTime
         Dim sngWeeksIn, sngWeeksToGo As Single
         Dim intTotalPreg As Integer = 280
@@ -57,38 +57,38 @@ Public Class Form1
             ' Date has not past so do the Progressbars
 
             ' Days To Go 
-            d4 = intDue - intToday
-            lblDaystogo.Text = CStr(d4)
+            intDays = intDue - intToday
+            lblDaystogo.Text = CStr(intDays)
 
             ' Weeks To Go
-            sngWeeksToGo = d4 / 7
+            sngWeeksToGo = intDays / 7
             lblWeeksToGo.Text = String.Format("{0:n1}", sngWeeksToGo)
 
             ' Days In
-            d4 = intTotalPreg - d4
-            lblDaysIn.Text = CStr(d4)
+            intDays = intTotalPreg - intDays
+            lblDaysIn.Text = CStr(intDays)
 
             ' Weeks In
-            sngWeeksIn = d4 / 7
+            sngWeeksIn = intDays / 7
             lblWeeksIn.Text = String.Format("{0:n1}", sngWeeksIn)
 
             ' Only the first matching Case runs, so 91 goes to the first trimester and 182 to the
             ' second. A negative count matches no Case and leaves the bars as they were.
-            Select Case d4
+            Select Case intDays
                 Case 0 To 91
                     ' The value must stay within the bar's Minimum and Maximum from the designer
                     ' (0-91, 91-182 and 182-281), or the bar throws.
-                    ProgressBar1T.Value = d4
+                    ProgressBar1T.Value = intDays
                     ProgressBar2T.Value = 91
                     ProgressBar3T.Value = 182
                 Case 91 To 182
                     ProgressBar1T.Value = 91
-                    ProgressBar2T.Value = d4
+                    ProgressBar2T.Value = intDays
                     ProgressBar3T.Value = 182
                 Case 182 To 281
                     ProgressBar1T.Value = 91
                     ProgressBar2T.Value = 182
-                    ProgressBar3T.Value = d4
+                    ProgressBar3T.Value = intDays
                 Case > 281
                     ProgressBar1T.Value = 91
                     ProgressBar2T.Value = 182
